@@ -414,6 +414,7 @@ Public Class frmPrinting
     Public Sub PrintPageHandler(sender As Object, e As PrintPageEventArgs)
 
         rtPrintableArea = e.PageSettings.PrintableArea
+        If rtPrintableArea.IsEmpty Then rtPrintableArea = e.PageBounds ' Mono leaves PrintableArea empty (0,0,0,0); lay out on the whole page.
         Dim _leftPageMargin As Single = rtPrintableArea.Left
         Dim _topPageMargin As Single = rtPrintableArea.Top
         ' The printable-area offset is added to the top and left margins and subtracted from the
@@ -443,8 +444,9 @@ Public Class frmPrinting
         HorizontalCenterPosition = (MarginsRectangle.Right - MarginsRectangle.Left) / 2 + LeftMargin
 
         ' The text colour is stored as a Win32 colour in the "Settings" section. When it is
-        ' absent, the colour defaults to PanelBack's background colour.
-        PrintTextColor = New SolidBrush(ColorTranslator.FromWin32((SettingsFile.GetInteger("Settings", "TextColor", ColorTranslator.ToWin32(Me.PanelBack.BackColor)))))
+        ' absent, the colour defaults to the form's background colour, the dark blue the Settings
+        ' page shows and resets to.
+        PrintTextColor = New SolidBrush(ColorTranslator.FromWin32((SettingsFile.GetInteger("Settings", "TextColor", ColorTranslator.ToWin32(Me.BackColor)))))
 
         ' Print the current page.
 
