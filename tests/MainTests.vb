@@ -137,6 +137,26 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub DeviceComboDrawsItsBorderAndDivider()
+        Using frm As frmMain = OpenMain(ExampleScanners)
+            Dim combo As CustomCombobox = frm.ComboBoxDevices
+            combo.Refresh()
+            Pump(0.3)
+            Using shot As New Bitmap(combo.Width, combo.Height)
+                Using g As Graphics = Graphics.FromImage(shot)
+                    g.CopyFromScreen(combo.PointToScreen(Point.Empty), Point.Empty, combo.Size)
+                End Using
+                Dim border As Integer = Color.FromArgb(28, 43, 78).ToArgb
+                Dim middle As Integer = combo.Height \ 2
+                Assert.Equal(border, shot.GetPixel(0, middle).ToArgb)
+                Assert.Equal(border, shot.GetPixel(combo.Width - 1, middle).ToArgb)
+                Assert.Equal(border, shot.GetPixel(combo.Width - SystemInformation.HorizontalScrollBarArrowWidth, middle).ToArgb)
+                Assert.NotEqual(border, shot.GetPixel(combo.Width \ 2, 1).ToArgb)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ToastSitsInThePointersQuarterAndClosesAfterItsCount()
         Dim main As New frmMain
         FormPointStartup = New Point(100, 50)

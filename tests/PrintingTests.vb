@@ -121,10 +121,7 @@ Public Class PrintingTests
 
     <Fact>
     Public Sub SafeImageFromFileLeavesTheFileFree()
-        Dim png As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".png")
-        Using bmp As New Bitmap(30, 20)
-            bmp.Save(png, Imaging.ImageFormat.Png)
-        End Using
+        Dim png As String = TempPng(30, 20)
         Using img As Image = SafeImageFromFile(png)
             ' No handle of this process still points at the file.
             Assert.DoesNotContain(png, IO.Directory.GetFiles("/proc/self/fd").Select(Function(fd) Run("readlink", fd).Trim))

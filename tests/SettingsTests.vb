@@ -50,10 +50,7 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub ChosenBackgroundIsKeptAndCtrlClickResetsIt()
-        Dim png As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".png")
-        Using bmp As New Bitmap(70, 99)
-            bmp.Save(png, Imaging.ImageFormat.Png)
-        End Using
+        Dim png As String = TempPng(70, 99)
         SettingsFile.WriteString("Printing", "LogoPath", "")
 
         Using frm As New frmSettings

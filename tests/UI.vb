@@ -44,6 +44,15 @@ Public Module UI
         End Using
     End Function
 
+    ''' <summary>A new PNG file of this size in the temporary folder.</summary>
+    Public Function TempPng(Width As Integer, Height As Integer) As String
+        Dim png As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".png")
+        Using bmp As New Bitmap(Width, Height)
+            bmp.Save(png, Imaging.ImageFormat.Png)
+        End Using
+        Return png
+    End Function
+
     Public Sub Pump(Seconds As Double)
         Dim until As Date = Now.AddSeconds(Seconds)
         While Now < until
