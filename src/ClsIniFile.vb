@@ -4,7 +4,7 @@
 ''' chosen last.
 ''' </summary>
 Public Class ClsIniFile
-    Public FileName As String = ""
+    Private ReadOnly FileName As String
 
     Public Sub New(_FileName As String)
         FileName = _FileName

@@ -7,7 +7,7 @@ Public Class frmMain
     Private ReadOnly PageOrigins() As String = {"ConnectedDevice", "BasicSetup", "UseFul"}
     Friend ReadOnly PageLists() As List(Of ClsCommands) = {New List(Of ClsCommands), New List(Of ClsCommands), New List(Of ClsCommands)}
     ' 0 to 2 are the command pages, 3 is the Settings page.
-    Friend ActualPage As Integer = 3
+    Private ActualPage As Integer = 3
     Private PageLabels() As Label
 
     Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -1,6 +1,7 @@
 ''' <summary>The settings file and the Settings page.</summary>
 Public Class SettingsTests
-    Private ReadOnly Ini As New ClsIniFile(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName(), "Settings.ini"))
+    Private ReadOnly IniPath As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName(), "Settings.ini")
+    Private ReadOnly Ini As New ClsIniFile(IniPath)
 
     <Fact>
     Public Sub MissingFileSectionOrKeyGivesTheDefault()
@@ -30,7 +31,7 @@ Public Class SettingsTests
         Assert.Equal("Basic", Ini.GetString("BasicSetup", "PrintTitleText", ""))
         Assert.Equal("PDF", Ini.GetString("UseFul", "Printer", ""))
         Assert.Equal("", Ini.GetString("BasicSetup", "Printer", ""))
-        Assert.Equal({"[UseFul]", "PrintTitleText=Useful = codes", "Printer=PDF", "[BasicSetup]", "PrintTitleText=Basic"}, IO.File.ReadAllLines(Ini.FileName))
+        Assert.Equal({"[UseFul]", "PrintTitleText=Useful = codes", "Printer=PDF", "[BasicSetup]", "PrintTitleText=Basic"}, IO.File.ReadAllLines(IniPath))
     End Sub
 
     <Fact>
