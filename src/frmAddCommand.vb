@@ -95,7 +95,8 @@ Public Class frmAddCommand
                 obj.CommandValue = arrayCmds(0).Trim
                 obj.Description = arrayCmds(2).Trim
                 obj.CommandType = arrayCmds(4).Trim
-                obj.RangeDetails = arrayCmds(5).Trim
+                ' A line that ends after the type has no range details.
+                obj.RangeDetails = If(arrayCmds.Length > 5, arrayCmds(5).Trim, "")
                 oEasySetLst.Add(obj)
 
             End If

@@ -123,6 +123,7 @@ Public Class frmEditCommand
                 ' Draw the text of the current item.
                 e.Graphics.DrawString(combo.Items(index).ToString(), e.Font, foreBrush, e.Bounds, StringFormat.GenericDefault)
             End If
+            brush.Dispose()
         End If
     End Sub
     Private Sub Panel3_Paint(sender As Object, e As PaintEventArgs) Handles Panel3.Paint
@@ -189,12 +190,17 @@ Public Class frmEditCommand
     End Sub
     Private Sub Label1_MouseHover(sender As Object, e As EventArgs) Handles LabelUpdate.MouseHover
         Dim ctrl As Label = CType(sender, Label)
+        Dim oldFont As Font = ctrl.Font
         ctrl.Font = New Font(ctrl.Font.Name, ctrl.Font.Size, FontStyle.Bold)
+        ' The label starts with the form's font, which stays; the fonts made here are its own.
+        If oldFont IsNot Me.Font Then oldFont.Dispose()
     End Sub
 
     Private Sub Label1_MouseLeave(sender As Object, e As EventArgs) Handles LabelUpdate.MouseLeave
         Dim ctrl As Label = CType(sender, Label)
+        Dim oldFont As Font = ctrl.Font
         ctrl.Font = New Font(ctrl.Font.Name, ctrl.Font.Size, FontStyle.Regular)
+        If oldFont IsNot Me.Font Then oldFont.Dispose()
     End Sub
 
     Private Sub PanelTop_Paint(sender As Object, e As PaintEventArgs) Handles PanelTop.Paint

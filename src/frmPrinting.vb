@@ -203,6 +203,7 @@ Public Class frmPrinting
                 myBrush = brsh
                 e.Graphics.DrawString(combo.Items(Index).ToString(), e.Font, myBrush, e.Bounds, StringFormat.GenericDefault)
             End If
+            brsh.Dispose()
         End If
     End Sub
 
@@ -485,7 +486,7 @@ Public Class frmPrinting
                     ' Look-ahead uses the height of the next barcode, so the first barcode on a
                     ' page is always drawn. The check reserves TextHeight even when captions are
                     ' hidden.
-                    If currentPrintPosition + bc.BarcodeHeight + TextHeight + SpaceBetweenCodes > MarginsRectangle.Bottom Then
+                    If currentPrintPosition + cm(bc.BarcodeHeight, e, "Y") + TextHeight + SpaceBetweenCodes > MarginsRectangle.Bottom Then
                         PrintNextCode = False
                     End If
                 End If
@@ -501,7 +502,7 @@ Public Class frmPrinting
             e.HasMorePages = False
         End If
 
-
+        PrintTextColor.Dispose()
     End Sub
     Public Sub PrintHeaderAndFooter(e As PrintPageEventArgs, isBarcode As Boolean)
 
@@ -509,7 +510,13 @@ Public Class frmPrinting
         Dim PrintLogoPath As String = modDeclares.SettingsFile.GetString("Printing", "LogoPath", "")
 
         If PrintLogoPath <> "" And File.Exists(PrintLogoPath) Then
-            e.Graphics.DrawImage(modDeclares.SafeImageFromFile(PrintLogoPath), CInt(rtPrintableArea.Left), CInt(rtPrintableArea.Top), CInt(rtPrintableArea.Width), CInt(rtPrintableArea.Height))
+            Try
+                Using PrintLogo As Image = modDeclares.SafeImageFromFile(PrintLogoPath)
+                    e.Graphics.DrawImage(PrintLogo, CInt(rtPrintableArea.Left), CInt(rtPrintableArea.Top), CInt(rtPrintableArea.Width), CInt(rtPrintableArea.Height))
+                End Using
+            Catch ' No longer a readable image: the built-in background, as the Settings page then shows.
+                e.Graphics.DrawImage(My.Resources.DocumentBackGround, CInt(rtPrintableArea.Left), CInt(rtPrintableArea.Top), CInt(rtPrintableArea.Width), CInt(rtPrintableArea.Height))
+            End Try
         Else
             e.Graphics.DrawImage(My.Resources.DocumentBackGround, CInt(rtPrintableArea.Left), CInt(rtPrintableArea.Top), CInt(rtPrintableArea.Width), CInt(rtPrintableArea.Height))
 
@@ -551,7 +558,9 @@ Public Class frmPrinting
 
         e.Graphics.DrawString("  Page : " & ActualPage, LabelPrint.Font, PrintTextColor, TitleAreaRectangle, stringFormatLeft)
 
-        e.Graphics.DrawRectangle(New Pen(PrintTextColor), Rectangle.Round(TitleAreaRectangle))
+        Using TitlePen As New Pen(PrintTextColor)
+            e.Graphics.DrawRectangle(TitlePen, Rectangle.Round(TitleAreaRectangle))
+        End Using
 
     End Sub
 
@@ -565,9 +574,10 @@ Public Class frmPrinting
         Dim CenterBarcodePosX As Integer = CInt(HorizontalCenterPosition - (BarWidth / 2))
         Dim CenterBarcodePosY As Integer = currentPrintPosition
         Dim bcrect As New Rectangle(CenterBarcodePosX, CenterBarcodePosY, BarWidth, BarHeight)
-        ' Draw the barcode
+        ' Draw the barcode. One that zint could not make has no image and no height; its caption
+        ' still shows.
 
-        e.Graphics.DrawImage(bc.Barcode, CenterBarcodePosX, CenterBarcodePosY, BarWidth, BarHeight)
+        If bc.Barcode IsNot Nothing Then e.Graphics.DrawImage(bc.Barcode, CenterBarcodePosX, CenterBarcodePosY, BarWidth, BarHeight)
 
 
         If Me.CheckBoxShowText.Checked = True Then
@@ -627,12 +637,17 @@ Public Class frmPrinting
 
     Private Sub Label1_MouseHover(sender As Object, e As EventArgs) Handles LabelPrint.MouseHover, LabelPreview.MouseHover
         Dim lbl As Label = DirectCast(sender, Label)
+        Dim oldFont As Font = lbl.Font
         lbl.Font = New Font(lbl.Font.Name, lbl.Font.Size, FontStyle.Bold) ' Keep the original font size
+        ' The label starts with the form's font, which stays; the fonts made here are its own.
+        If oldFont IsNot Me.Font Then oldFont.Dispose()
     End Sub
 
     Private Sub Label1_MouseLeave(sender As Object, e As EventArgs) Handles LabelPrint.MouseLeave, LabelPreview.MouseLeave
         Dim lbl As Label = DirectCast(sender, Label)
+        Dim oldFont As Font = lbl.Font
         lbl.Font = New Font(lbl.Font.Name, lbl.Font.Size, FontStyle.Regular) ' Keep the original font size
+        If oldFont IsNot Me.Font Then oldFont.Dispose()
     End Sub
 
     Private Sub LabelPrint_Click(sender As Object, e As EventArgs) Handles LabelPrint.Click, PictureBoxPrint.Click
@@ -690,6 +705,15 @@ Public Class frmPrinting
             ActlstTexts.Clear()
         End If
 
+        ' Each run of the document consumes the lists: the preview's rendering, then the print
+        ' button of the preview window. Every run starts again from these.
+        Dim PreviewBarcodes = ActlstBarcodes.ToList(), PreviewTexts = ActlstTexts.ToList()
+        AddHandler PrntDoc.BeginPrint, Sub()
+                                           ActlstBarcodes = PreviewBarcodes.ToList()
+                                           ActlstTexts = PreviewTexts.ToList()
+                                           ActualPage = 1
+                                           ActualBarcode = 1
+                                       End Sub
 
         ActualPage = 1
         ActualBarcode = 1

@@ -36,7 +36,11 @@ Public Class frmSettings
         Dim LogoPath As String = SettingsFile.GetString("Printing", "LogoPath", "")
 
         If LogoPath <> "" And IO.File.Exists(LogoPath) Then
-            PictureBoxBackGround.Image = Bitmap.FromFile(LogoPath)
+            Try
+                PictureBoxBackGround.Image = Bitmap.FromFile(LogoPath)
+            Catch ' No longer a readable image: the built-in one, as printing then uses.
+                PictureBoxBackGround.Image() = My.Resources.DocumentBackGround
+            End Try
         Else
             PictureBoxBackGround.Image() = My.Resources.DocumentBackGround
         End If
@@ -53,7 +57,9 @@ Public Class frmSettings
     End Sub
 
     Private Sub ToolTipSettings_Popup(sender As Object, e As PopupEventArgs) Handles ToolTipSettings.Popup
-        Dim toolTipSize As Size = TextRenderer.MeasureText(ToolTipSettings.GetToolTip(e.AssociatedControl), New Font("Segoe UI", 9))
+        Dim toolTipFont As New Font("Segoe UI", 9)
+        Dim toolTipSize As Size = TextRenderer.MeasureText(ToolTipSettings.GetToolTip(e.AssociatedControl), toolTipFont)
+        toolTipFont.Dispose()
         ' Extra height keeps the text drawn at a 2-pixel offset in Draw from being clipped.
         toolTipSize.Height += 9
         e.ToolTipSize = toolTipSize
@@ -61,15 +67,20 @@ Public Class frmSettings
 
     Private Sub ToolTipSettings_Draw(sender As Object, e As DrawToolTipEventArgs) Handles ToolTipSettings.Draw
         Dim brush As New SolidBrush(Color.FromArgb(32, 54, 100))
+        Dim pen As New Pen(Color.FromArgb(32, 54, 100))
+        Dim toolTipFont As New Font("Segoe UI", 9)
 
         e.Graphics.FillRectangle(Brushes.White, e.Bounds)
         ' Width and height shrink by 1 so the right and bottom border lines fall inside the
         ' bounds.
-        e.Graphics.DrawRectangle(New Pen(Color.FromArgb(32, 54, 100)), New Rectangle(e.Bounds.X,
+        e.Graphics.DrawRectangle(pen, New Rectangle(e.Bounds.X,
                                                                     e.Bounds.Y,
                                                                       e.Bounds.Width - 1,
                                                                       e.Bounds.Height - 1))
-        e.Graphics.DrawString(e.ToolTipText, New Font("Segoe UI", 9), brush, e.Bounds.X + 2, e.Bounds.Y + 2)
+        e.Graphics.DrawString(e.ToolTipText, toolTipFont, brush, e.Bounds.X + 2, e.Bounds.Y + 2)
+        brush.Dispose()
+        pen.Dispose()
+        toolTipFont.Dispose()
     End Sub
 
     Private Sub PanelPrintColorInner_Paint(sender As Object, e As PaintEventArgs) Handles PanelPrintColorInner.Paint

@@ -63,6 +63,8 @@ Public Class DialogTests
         End Using
 
         Assert.Contains("RDTIME", all)
+        ' The database line of PREFIX ends after its type, with no range details.
+        Assert.Contains("PREFIX", all)
         Assert.DoesNotContain("SETUPE", all)
         Assert.DoesNotContain("BEEPON", all)
         Assert.DoesNotContain("ALLENA", all)

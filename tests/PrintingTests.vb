@@ -12,37 +12,116 @@ Public Class PrintingTests
         Return list
     End Function
 
-    <Fact>
-    Public Sub PrintingTwoCommandsWritesPagesWithTheirBarcodes()
-        SettingsFile.WriteInteger("UseFul", "BarcodeType", 0)
-        SettingsFile.WriteString("UseFul", "IncludeFacdef", "Yes")
-        SettingsFile.WriteString("UseFul", "PrintListOnLastpage", "Yes")
+    ''' <summary>
+    ''' Runs Print and gives back the PDF file that CUPS writes into ~/PDF for it, once it is whole.
+    ''' </summary>
+    Private Shared Function Printed(Print As Action) As String
         Dim folder As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         IO.Directory.CreateDirectory(folder)
         Dim before() As String = IO.Directory.GetFiles(folder)
-
-        WhenShown(Of frmPrinting)(Sub(f)
-                                      Assert.Equal("PDF", f.ComboBoxPrinters.Text)
-                                      Click(f.LabelPrint)
-                                  End Sub)
-        Using frm As New frmPrinting(TwoCommands(), "UseFul")
-            frm.ShowDialog()
-        End Using
-
-        ' CUPS writes the printed sheets into ~/PDF; its images are the background and the barcodes.
-        Dim pdf As String = Nothing, info As String = ""
+        Print()
         For i As Integer = 1 To 300
-            pdf = IO.Directory.GetFiles(folder).Except(before).FirstOrDefault
-            If pdf IsNot Nothing Then info = Run("pdfinfo", """" & pdf & """")
-            If info.Contains("Pages:") Then Exit For
+            Dim pdf As String = IO.Directory.GetFiles(folder).Except(before).FirstOrDefault
+            If pdf IsNot Nothing AndAlso Run("pdfinfo", """" & pdf & """").Contains("Pages:") Then Return pdf
             Threading.Thread.Sleep(100)
         Next
+        Return Nothing
+    End Function
+
+    Private Shared Sub PrintUsefulAsOneDCodesWithTheListLast()
+        SettingsFile.WriteInteger("UseFul", "BarcodeType", 0)
+        SettingsFile.WriteString("UseFul", "IncludeFacdef", "Yes")
+        SettingsFile.WriteString("UseFul", "PrintListOnLastpage", "Yes")
+    End Sub
+
+    <Fact>
+    Public Sub PrintingTwoCommandsWritesPagesWithTheirBarcodes()
+        PrintUsefulAsOneDCodesWithTheListLast()
+        Dim pdf As String = Printed(Sub()
+                                        WhenShown(Of frmPrinting)(Sub(f)
+                                                                      Assert.Equal("PDF", f.ComboBoxPrinters.Text)
+                                                                      Click(f.LabelPrint)
+                                                                  End Sub)
+                                        Using frm As New frmPrinting(TwoCommands(), "UseFul")
+                                            frm.ShowDialog()
+                                        End Using
+                                    End Sub)
+
+        ' The PDF's images are the background and the barcodes.
+        Dim info As String = Run("pdfinfo", """" & pdf & """")
         Dim imagesPerPage = Run("pdfimages", "-list """ & pdf & """").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Skip(2) _
             .GroupBy(Function(line) line.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)(0)).Select(Function(g) g.Count)
-        ' Page 1: Enter setup, Factory default, Enter setup, BEEPVL2; page 2: BEEPTN1, Exit setup;
-        ' page 3: the command list, with the background alone.
+        ' Page 1: Enter setup, Factory default, Enter setup (BEEPVL2 and the gap below it would
+        ' pass the bottom margin); page 2: BEEPVL2, BEEPTN1, Exit setup; page 3: the command list,
+        ' with the background alone.
         Assert.Contains("Pages:           3", info)
-        Assert.Equal({5, 3, 1}, imagesPerPage)
+        Assert.Equal({4, 4, 1}, imagesPerPage)
+    End Sub
+
+    <Fact>
+    Public Sub PrintButtonOfThePreviewPrintsThePreviewedPages()
+        PrintUsefulAsOneDCodesWithTheListLast()
+        Dim previewed As Integer
+        Dim pdf As String = Printed(Sub()
+                                        WhenShown(Of PrintPreviewDialog)(Sub(p)
+                                                                             p.PrintPreviewControl.Refresh()
+                                                                             previewed = Field(Of PreviewPageInfo())(p.PrintPreviewControl, "page_infos").Length
+                                                                             ' What the preview window's print button does.
+                                                                             p.Document.PrintController = New StandardPrintController
+                                                                             p.Document.Print()
+                                                                             p.Close()
+                                                                         End Sub)
+                                        Using frm As New frmPrinting(TwoCommands(), "UseFul")
+                                            frm.Show()
+                                            Click(frm.LabelPreview)
+                                        End Using
+                                    End Sub)
+        Assert.Equal(3, previewed)
+        Assert.Contains("Pages:           3", Run("pdfinfo", """" & pdf & """"))
+    End Sub
+
+    ''' <summary>Lays out the first page of FillBarcodeList's barcodes on an A4 sheet.</summary>
+    Private Shared Sub PrintFirstPage(frm As frmPrinting)
+        Using sheet As New Bitmap(827, 1169), g As Graphics = Graphics.FromImage(sheet)
+            frm.FillBarcodeList()
+            frm.PrintPageHandler(frm, New PrintPageEventArgs(g, New Rectangle(0, 0, 827, 1169), New Rectangle(0, 0, 827, 1169), New PageSettings))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ABarcodeThatWouldPassTheBottomMarginStartsTheNextPage()
+        Dim settings As New List(Of clsBarcodeList)
+        For i As Integer = 1 To 55
+            settings.AddRange(TwoCommands())
+        Next
+        Using frm As New frmPrinting(settings, "ConnectedDevice")
+            frm.Show()
+            frm.ComboBoxBarcodeType.SelectedIndex = 2
+            frm.CheckBoxIncludeFacdef.Checked = True
+            frm.ComboBoxGap.SelectedIndex = 2
+            PrintFirstPage(frm)
+            ' Factory default fits below the title; the 10 cm code of the 110 settings does not.
+            Assert.Single(Field(Of List(Of clsBarcodeList))(frm, "ActlstBarcodes"))
+            Assert.InRange(Field(Of Double)(frm, "currentPrintPosition") - Field(Of Double)(frm, "SpaceBetweenCodes"), 0, Field(Of Rectangle)(frm, "MarginsRectangle").Bottom)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ABarcodeThatZintCannotMakeKeepsItsCaptionAndThePageGoesOn()
+        Dim settings As New List(Of clsBarcodeList)
+        Dim barcode As New clsBarcodeList
+        ' CODE128 holds no euro sign.
+        barcode.Setvalues("Data format", 0, Nothing, "", 0, 0, "DFMADDPRICE " & ChrW(&H20AC))
+        settings.Add(barcode)
+        Using frm As New frmPrinting(settings, "ConnectedDevice")
+            frm.Show()
+            frm.ComboBoxBarcodeType.SelectedIndex = 0
+            frm.CheckBoxIncludeFacdef.Checked = False
+            PrintFirstPage(frm)
+            ' Enter setup, the data format's caption alone and Exit setup, all on page 1.
+            Assert.Empty(Field(Of List(Of clsBarcodeList))(frm, "ActlstBarcodes"))
+            Assert.Equal(4, Field(Of Integer)(frm, "ActualBarcode"))
+        End Using
     End Sub
 
     <Theory>
