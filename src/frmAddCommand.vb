@@ -180,12 +180,12 @@ Public Class frmAddCommand
         Me.Close()
     End Sub
 
-    Private Sub Label1_MouseHover(sender As Object, e As EventArgs) Handles LabelButtonAdd.MouseHover
+    Private Sub LabelButton_MouseHover(sender As Object, e As EventArgs) Handles LabelButtonAdd.MouseHover
         Dim _label As Label = sender
         _label.Font = New Font(_label.Font.Name, LabelButtonAdd.Font.Size, FontStyle.Bold)
     End Sub
 
-    Private Sub Label1_MouseLeave(sender As Object, e As EventArgs) Handles LabelButtonAdd.MouseLeave
+    Private Sub LabelButton_MouseLeave(sender As Object, e As EventArgs) Handles LabelButtonAdd.MouseLeave
         Dim _label As Label = sender
         _label.Font = New Font(_label.Font.Name, LabelButtonAdd.Font.Size, FontStyle.Regular)
     End Sub

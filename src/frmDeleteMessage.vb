@@ -45,12 +45,12 @@ Public Class frmDeleteMessage
         Me.Close()
     End Sub
 
-    Private Sub Label1_MouseHover(sender As Object, e As EventArgs) Handles LabelYes.MouseHover, LabelNo.MouseHover
+    Private Sub LabelButton_MouseHover(sender As Object, e As EventArgs) Handles LabelYes.MouseHover, LabelNo.MouseHover
         Dim Label As Label = DirectCast(sender, Label)
         Label.Font = New Font(Label.Font.Name, Label.Font.Size, FontStyle.Bold)
     End Sub
 
-    Private Sub Label1_MouseLeave(sender As Object, e As EventArgs) Handles LabelYes.MouseLeave, LabelNo.MouseLeave
+    Private Sub LabelButton_MouseLeave(sender As Object, e As EventArgs) Handles LabelYes.MouseLeave, LabelNo.MouseLeave
         Dim Label As Label = DirectCast(sender, Label)
         Label.Font = New Font(Label.Font.Name, Label.Font.Size, FontStyle.Regular)
     End Sub

@@ -188,7 +188,7 @@ Public Class frmEditCommand
         End Select
         Me.Close()
     End Sub
-    Private Sub Label1_MouseHover(sender As Object, e As EventArgs) Handles LabelUpdate.MouseHover
+    Private Sub LabelButton_MouseHover(sender As Object, e As EventArgs) Handles LabelUpdate.MouseHover
         Dim ctrl As Label = CType(sender, Label)
         Dim oldFont As Font = ctrl.Font
         ctrl.Font = New Font(ctrl.Font.Name, ctrl.Font.Size, FontStyle.Bold)
@@ -196,7 +196,7 @@ Public Class frmEditCommand
         If oldFont IsNot Me.Font Then oldFont.Dispose()
     End Sub
 
-    Private Sub Label1_MouseLeave(sender As Object, e As EventArgs) Handles LabelUpdate.MouseLeave
+    Private Sub LabelButton_MouseLeave(sender As Object, e As EventArgs) Handles LabelUpdate.MouseLeave
         Dim ctrl As Label = CType(sender, Label)
         Dim oldFont As Font = ctrl.Font
         ctrl.Font = New Font(ctrl.Font.Name, ctrl.Font.Size, FontStyle.Regular)

@@ -635,7 +635,7 @@ Public Class frmPrinting
 
     End Sub
 
-    Private Sub Label1_MouseHover(sender As Object, e As EventArgs) Handles LabelPrint.MouseHover, LabelPreview.MouseHover
+    Private Sub LabelButton_MouseHover(sender As Object, e As EventArgs) Handles LabelPrint.MouseHover, LabelPreview.MouseHover
         Dim lbl As Label = DirectCast(sender, Label)
         Dim oldFont As Font = lbl.Font
         lbl.Font = New Font(lbl.Font.Name, lbl.Font.Size, FontStyle.Bold) ' Keep the original font size
@@ -643,7 +643,7 @@ Public Class frmPrinting
         If oldFont IsNot Me.Font Then oldFont.Dispose()
     End Sub
 
-    Private Sub Label1_MouseLeave(sender As Object, e As EventArgs) Handles LabelPrint.MouseLeave, LabelPreview.MouseLeave
+    Private Sub LabelButton_MouseLeave(sender As Object, e As EventArgs) Handles LabelPrint.MouseLeave, LabelPreview.MouseLeave
         Dim lbl As Label = DirectCast(sender, Label)
         Dim oldFont As Font = lbl.Font
         lbl.Font = New Font(lbl.Font.Name, lbl.Font.Size, FontStyle.Regular) ' Keep the original font size

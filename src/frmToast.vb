@@ -77,12 +77,12 @@ Public Class frmToast
 
     End Sub
 
-    Private Sub Label1_MouseHover(sender As Object, e As EventArgs) Handles LabelClose.MouseHover
+    Private Sub LabelButton_MouseHover(sender As Object, e As EventArgs) Handles LabelClose.MouseHover
         Dim x As Label = DirectCast(sender, Label)
         x.Font = New Font(x.Font.Name, + x.Font.Size, FontStyle.Bold)
     End Sub
 
-    Private Sub Label1_MouseLeave(sender As Object, e As EventArgs) Handles LabelClose.MouseLeave
+    Private Sub LabelButton_MouseLeave(sender As Object, e As EventArgs) Handles LabelClose.MouseLeave
         Dim x As Label = DirectCast(sender, Label)
         x.Font = New Font(x.Font.Name, + x.Font.Size, FontStyle.Regular)
     End Sub
