@@ -40,7 +40,7 @@ Partial Class frmPrinting
         Me.CheckBoxIncludeFacdef = New System.Windows.Forms.CheckBox()
         Me.ComboBoxGap = New System.Windows.Forms.ComboBox()
         Me.ComboBoxBarcodeType = New System.Windows.Forms.ComboBox()
-        Me.LabelCountryTitle = New System.Windows.Forms.Label()
+        Me.LabelGapTitle = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.PictureBoxBarcodeType = New System.Windows.Forms.PictureBox()
         Me.PictureBoxGap = New System.Windows.Forms.PictureBox()
@@ -143,7 +143,7 @@ Partial Class frmPrinting
         Me.PanelInner.Controls.Add(Me.CheckBoxIncludeFacdef)
         Me.PanelInner.Controls.Add(Me.ComboBoxGap)
         Me.PanelInner.Controls.Add(Me.ComboBoxBarcodeType)
-        Me.PanelInner.Controls.Add(Me.LabelCountryTitle)
+        Me.PanelInner.Controls.Add(Me.LabelGapTitle)
         Me.PanelInner.Controls.Add(Me.Label1)
         Me.PanelInner.Controls.Add(Me.PictureBoxBarcodeType)
         Me.PanelInner.Controls.Add(Me.PictureBoxGap)
@@ -304,19 +304,19 @@ Partial Class frmPrinting
         Me.ComboBoxBarcodeType.Size = New System.Drawing.Size(416, 24)
         Me.ComboBoxBarcodeType.TabIndex = 7
         '
-        'LabelCountryTitle
+        'LabelGapTitle
         '
-        Me.LabelCountryTitle.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.LabelGapTitle.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.LabelCountryTitle.AutoEllipsis = True
-        Me.LabelCountryTitle.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelCountryTitle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(54, Byte), Integer), CType(CType(100, Byte), Integer))
-        Me.LabelCountryTitle.Location = New System.Drawing.Point(10, 124)
-        Me.LabelCountryTitle.Name = "LabelCountryTitle"
-        Me.LabelCountryTitle.Size = New System.Drawing.Size(86, 24)
-        Me.LabelCountryTitle.TabIndex = 6
-        Me.LabelCountryTitle.Text = "Vertical gap : "
-        Me.LabelCountryTitle.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelGapTitle.AutoEllipsis = True
+        Me.LabelGapTitle.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelGapTitle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(54, Byte), Integer), CType(CType(100, Byte), Integer))
+        Me.LabelGapTitle.Location = New System.Drawing.Point(10, 124)
+        Me.LabelGapTitle.Name = "LabelGapTitle"
+        Me.LabelGapTitle.Size = New System.Drawing.Size(86, 24)
+        Me.LabelGapTitle.TabIndex = 6
+        Me.LabelGapTitle.Text = "Vertical gap : "
+        Me.LabelGapTitle.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label1
         '
@@ -487,7 +487,7 @@ Partial Class frmPrinting
     Friend WithEvents PanelInner As Panel
     Friend WithEvents ComboBoxGap As ComboBox
     Friend WithEvents ComboBoxBarcodeType As ComboBox
-    Friend WithEvents LabelCountryTitle As Label
+    Friend WithEvents LabelGapTitle As Label
     Friend WithEvents Label1 As Label
     Friend WithEvents Label4 As Label
     Friend WithEvents Label3 As Label

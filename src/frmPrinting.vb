@@ -311,21 +311,21 @@ Public Class frmPrinting
             ' Types 1 and 2 fold every setting into one 2D code. For example, commands "ABC" and
             ' "DEF" give "@ABC;DEF;". The text list keeps each command separately, without the
             ' "@".
-            Dim comma As String = "@"
+            Dim joinedCommands As String = "@"
             For Each lstsetting In OrilstBarcodes
                 Dim idSetting As New clsBarcodeList
-                comma = comma & lstsetting.Command & ";"
+                joinedCommands = joinedCommands & lstsetting.Command & ";"
                 idSetting.Command = lstsetting.Command
                 idSetting.Title = lstsetting.Title
                 newlistText.Add(idSetting)
 
             Next
-            Dim CommaSetting As New clsBarcodeList
-            CommaSetting.Command = comma
-            CommaSetting.Title = "Setup barcode"
-            CommaSetting.BarcodeType = "2D"
+            Dim JoinedSetting As New clsBarcodeList
+            JoinedSetting.Command = joinedCommands
+            JoinedSetting.Title = "Setup barcode"
+            JoinedSetting.BarcodeType = "2D"
 
-            newlistBarcode.Add(CommaSetting)
+            newlistBarcode.Add(JoinedSetting)
 
 
         End If
@@ -759,22 +759,22 @@ Public Class frmPrinting
     Public Sub SetLabelLocationAndSize(lbl As Label, pic As PictureBox)
 
 
-        Dim TestPadding As Integer = 16
+        Dim PictureMargin As Integer = 16
         lbl.Height = pic.Height - 6
         Dim yPos = CInt(pic.Height / 2 - lbl.Height / 2)
-        lbl.Width = pic.Width - (TestPadding * 2)
-        lbl.Location = New Point(pic.Location.X + TestPadding, pic.Location.Y + yPos)
+        lbl.Width = pic.Width - (PictureMargin * 2)
+        lbl.Location = New Point(pic.Location.X + PictureMargin, pic.Location.Y + yPos)
 
     End Sub
 
     Public Sub SetTextLocationAndSize(txt As TextBox, pic As PictureBox)
 
 
-        Dim TestPadding As Integer = 16
+        Dim PictureMargin As Integer = 16
         txt.Height = pic.Height - 6
         Dim yPos = CInt(pic.Height / 2 - txt.Height / 2)
-        txt.Width = pic.Width - (TestPadding * 2)
-        txt.Location = New Point(pic.Location.X + TestPadding, pic.Location.Y + yPos)
+        txt.Width = pic.Width - (PictureMargin * 2)
+        txt.Location = New Point(pic.Location.X + PictureMargin, pic.Location.Y + yPos)
 
 
     End Sub
@@ -782,13 +782,13 @@ Public Class frmPrinting
     Public Sub SetComboLocationAndSize(cmb As ComboBox, pic As PictureBox)
 
 
-        Dim TestPadding As Integer = 16
+        Dim PictureMargin As Integer = 16
         ' yPos is computed after the height is set, so it uses the height the control actually
         ' accepts. A ComboBox's height follows its font.
         cmb.Height = pic.Height - 6
         Dim yPos = CInt(pic.Height / 2 - cmb.Height / 2)
-        cmb.Width = pic.Width - (TestPadding * 2)
-        cmb.Location = New Point(pic.Location.X + TestPadding, pic.Location.Y + yPos)
+        cmb.Width = pic.Width - (PictureMargin * 2)
+        cmb.Location = New Point(pic.Location.X + PictureMargin, pic.Location.Y + yPos)
 
     End Sub
 End Class
