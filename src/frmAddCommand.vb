@@ -47,8 +47,7 @@ Public Class frmAddCommand
                 ' Only rows shown under the current filter are scanned, so ticked commands hidden
                 ' by the filter stay in oAddCommandLst. FillList re-ticks them when they reappear.
                 For Each row As DataGridViewRow In DataGridViewSettings.Rows
-                    Dim obj As New ClsCommands
-                    obj = oAddCommandLst.Find(Function(wo) wo.CommandValue = row.Cells(1).Value.ToString)
+                    Dim obj As ClsCommands = oAddCommandLst.Find(Function(wo) wo.CommandValue = row.Cells(1).Value.ToString)
 
                     If row.Cells(0).Value.ToString = True.ToString Then
                         If obj Is Nothing Then
@@ -67,7 +66,7 @@ Public Class frmAddCommand
 
                 count = oAddCommandLst.Count
 
-                LabelSelection.Text = IIf(count = 1, count & " command selected.", count & " commands selected.").ToString
+                LabelSelection.Text = If(count = 1, count & " command selected.", count & " commands selected.")
                 LabelButtonAdd.Enabled = (count <> 0)
                 PictureBoxAdd.Enabled = (count <> 0)
             End If
@@ -147,11 +146,10 @@ Public Class frmAddCommand
 
 
                 If _isValid Then
-                    Dim obj2 As New ClsCommands
-                    obj2 = oAddCommandLst.Find(Function(wo) wo.CommandValue = obj.CommandValue)
+                    Dim obj2 As ClsCommands = oAddCommandLst.Find(Function(wo) wo.CommandValue = obj.CommandValue)
 
                     DataGridViewSettings.Rows.Add(
-                        IIf(obj2 Is Nothing, False, True),
+                        obj2 IsNot Nothing,
                         obj.CommandValue,
                         obj.Description,
                         obj.CommandType

@@ -3,7 +3,7 @@
 ''' after the form closes.
 ''' </summary>
 Public Class frmEditCommand
-    Dim clsRec As New ClsCommands
+    Dim clsRec As ClsCommands
     ''' <summary>
     ''' Fills the labels from the record, then picks the editor by CommandType: a list for the
     ''' choice types, a text box for the rest.

@@ -369,21 +369,17 @@ Public Class frmPrinting
 
             If IO.File.Exists(modDeclares.ImageFileName) Then
                 Dim w As Double = 0
-                Dim h As Double = 0
                 ' 1D codes get a fixed height of 2 and a width from Get1DWidth. 2D codes are
                 ' square, so their height equals the width from Get2DWidth.
                 If itmbarc.BarcodeType = "1D" Then
                     w = modDeclares.Get1DWidth(itmbarc.Command)
-                    h = 2
-                    itmbarc.BarcodeHeight = h
+                    itmbarc.BarcodeHeight = 2
 
                     itmbarc.BarcodeWidth = w
-                    Dim img = modDeclares.SafeImageFromFile(modDeclares.ImageFileName)
-                    itmbarc.Barcode = img
+                    itmbarc.Barcode = modDeclares.SafeImageFromFile(modDeclares.ImageFileName)
                 Else
                     w = modDeclares.Get2DWidth(itmbarc.Command)
-                    Dim img = modDeclares.SafeImageFromFile(modDeclares.ImageFileName)
-                    itmbarc.Barcode = img
+                    itmbarc.Barcode = modDeclares.SafeImageFromFile(modDeclares.ImageFileName)
                     itmbarc.BarcodeWidth = w
                     itmbarc.BarcodeHeight = w
 
@@ -478,7 +474,7 @@ Public Class frmPrinting
             End If
 
             While (ActlstBarcodes.Count > 0 And PrintNextCode = True)
-                Dim bc As New clsBarcodeList
+                Dim bc As clsBarcodeList
                 PrintBarcode(e)
                 ActlstBarcodes.RemoveAt(0)
                 If ActlstBarcodes.Count > 0 Then
@@ -566,8 +562,7 @@ Public Class frmPrinting
 
     Public Sub PrintBarcode(e As PrintPageEventArgs)
 
-        Dim bc As New clsBarcodeList
-        bc = ActlstBarcodes(0)
+        Dim bc As clsBarcodeList = ActlstBarcodes(0)
 
         Dim BarWidth As Integer = cm(bc.BarcodeWidth, e, "X")
         Dim BarHeight As Integer = cm(bc.BarcodeHeight, e, "Y")
@@ -600,8 +595,7 @@ Public Class frmPrinting
 
     Public Sub PrintSettingsText(e As PrintPageEventArgs)
 
-        Dim bc As New clsBarcodeList
-        bc = ActlstTexts(0)
+        Dim bc As clsBarcodeList = ActlstTexts(0)
         Dim CenterBarcodePosY As Single = currentPrintPosition
 
         ' Two columns: the command starts 1 unit in and is 8 wide, and the title starts at 9.5 and

@@ -42,7 +42,7 @@ Public Class frmToast
         Dim ptStart As Point = FormPointStartup
         Dim cursorPos As Point = Cursor.Position
 
-        Dim startPoint As Point = New Point(ptStart.X, ptStart.Y)
+        Dim startPoint As Point
 
         ' Picks the quarter of the main window holding the pointer and places the toast 10 pixels
         ' in from that corner.
@@ -79,12 +79,12 @@ Public Class frmToast
 
     Private Sub LabelButton_MouseHover(sender As Object, e As EventArgs) Handles LabelClose.MouseHover
         Dim x As Label = DirectCast(sender, Label)
-        x.Font = New Font(x.Font.Name, + x.Font.Size, FontStyle.Bold)
+        x.Font = New Font(x.Font.Name, x.Font.Size, FontStyle.Bold)
     End Sub
 
     Private Sub LabelButton_MouseLeave(sender As Object, e As EventArgs) Handles LabelClose.MouseLeave
         Dim x As Label = DirectCast(sender, Label)
-        x.Font = New Font(x.Font.Name, + x.Font.Size, FontStyle.Regular)
+        x.Font = New Font(x.Font.Name, x.Font.Size, FontStyle.Regular)
     End Sub
 
     Private Sub LabelClose_Click(sender As Object, e As EventArgs) Handles LabelClose.Click
@@ -95,8 +95,7 @@ Public Class frmToast
     ''' A 108x48 picture gives a 60x42 label offset by (24, 3), centered on the image.
     ''' </summary>
     Public Sub SetLabelLocationAndSize(ByVal lbl As Label, ByVal pic As PictureBox)
-        Dim marginX As New Integer
-        marginX = 24
+        Dim marginX As Integer = 24
         lbl.Height = pic.Height - 6
         Dim marginY As Integer = pic.Height / 2 - lbl.Height / 2
         lbl.Width = pic.Width - marginX * 2
