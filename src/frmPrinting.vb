@@ -71,14 +71,14 @@ Public Class frmPrinting
         For Each _printer As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
             ' The loops do not stop at a match, so the last matching printer wins. A Microsoft PDF
             ' printer is preferred over any other PDF printer.
-            If _printer.ToString().ToUpper().Contains("PDF") AndAlso _printer.ToString().ToUpper().Contains("MICROSOFT") Then
-                DefaultPrinter = _printer.ToString()
+            If _printer.ToUpper().Contains("PDF") AndAlso _printer.ToUpper().Contains("MICROSOFT") Then
+                DefaultPrinter = _printer
             End If
         Next
         If DefaultPrinter = "" Then
             For Each _printer As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
-                If _printer.ToString().ToUpper().Contains("PDF") Then
-                    DefaultPrinter = _printer.ToString()
+                If _printer.ToUpper().Contains("PDF") Then
+                    DefaultPrinter = _printer
                 End If
             Next
         End If
@@ -86,7 +86,7 @@ Public Class frmPrinting
         Dim savedPrinter As String = modDeclares.SettingsFile.GetString(Origin, "Printer", DefaultPrinter)
         For Each _printer As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
             Me.ComboBoxPrinters.Items.Add(_printer)
-            If savedPrinter = _printer.ToString() Then
+            If savedPrinter = _printer Then
                 Me.ComboBoxPrinters.Tag = printerIndex
             End If
             printerIndex = printerIndex + 1
@@ -104,9 +104,9 @@ Public Class frmPrinting
         ' range.
         Me.ComboBoxBarcodeType.SelectedIndex = modDeclares.SettingsFile.GetInteger(Origin, "BarcodeType", 2)
         Me.ComboBoxGap.SelectedIndex = modDeclares.SettingsFile.GetInteger(Origin, "GapBetweenCodes", 0)
-        Me.CheckBoxIncludeFacdef.Checked = IIf(modDeclares.SettingsFile.GetString(Origin, "IncludeFacdef", "Yes") = "Yes", True, False)
-        Me.CheckBoxPrintListOnLastpage.Checked = IIf(modDeclares.SettingsFile.GetString(Origin, "PrintListOnLastpage", "No") = "Yes", True, False)
-        Me.CheckBoxShowText.Checked = IIf(modDeclares.SettingsFile.GetString(Origin, "ShowBarcodeText", "Yes") = "Yes", True, False)
+        Me.CheckBoxIncludeFacdef.Checked = modDeclares.SettingsFile.GetString(Origin, "IncludeFacdef", "Yes") = "Yes"
+        Me.CheckBoxPrintListOnLastpage.Checked = modDeclares.SettingsFile.GetString(Origin, "PrintListOnLastpage", "No") = "Yes"
+        Me.CheckBoxShowText.Checked = modDeclares.SettingsFile.GetString(Origin, "ShowBarcodeText", "Yes") = "Yes"
         Me.TextBoxPrintTitle.Text = modDeclares.SettingsFile.GetString(Origin, "PrintTitleText", "")
         Me.TextBoxSubTitle.Text = modDeclares.SettingsFile.GetString(Origin, "PrintSubTitleText", "")
 
@@ -146,21 +146,21 @@ Public Class frmPrinting
     Private Sub CheckBoxIncludeFacdef_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxIncludeFacdef.CheckedChanged
 
         If isLoaded = True Then
-            modDeclares.SettingsFile.WriteString(Origin, "IncludeFacdef", IIf(Me.CheckBoxIncludeFacdef.Checked = True, "Yes", "No").ToString())
+            modDeclares.SettingsFile.WriteString(Origin, "IncludeFacdef", If(Me.CheckBoxIncludeFacdef.Checked, "Yes", "No"))
         End If
     End Sub
 
     Private Sub CheckBoxPrintListOnLastpage_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxPrintListOnLastpage.CheckedChanged
 
         If isLoaded = True Then
-            modDeclares.SettingsFile.WriteString(Origin, "PrintListOnLastpage", IIf(Me.CheckBoxPrintListOnLastpage.Checked = True, "Yes", "No").ToString())
+            modDeclares.SettingsFile.WriteString(Origin, "PrintListOnLastpage", If(Me.CheckBoxPrintListOnLastpage.Checked, "Yes", "No"))
         End If
     End Sub
 
     Private Sub CheckBoxShowText_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxShowText.CheckedChanged
 
         If isLoaded = True Then
-            modDeclares.SettingsFile.WriteString(Origin, "ShowBarcodeText", IIf(Me.CheckBoxShowText.Checked = True, "Yes", "No").ToString())
+            modDeclares.SettingsFile.WriteString(Origin, "ShowBarcodeText", If(Me.CheckBoxShowText.Checked, "Yes", "No"))
         End If
     End Sub
 
@@ -607,7 +607,7 @@ Public Class frmPrinting
         stringFormat.LineAlignment = StringAlignment.Center
 
         ' A leading "@" is dropped, so "@FACDEF" prints as "FACDEF : ".
-        e.Graphics.DrawString(IIf(bc.Command.StartsWith("@"), Mid(bc.Command, 2), bc.Command).ToString() & " : ", LabelPrint.Font, PrintTextColor, CommandRectangle, stringFormat)
+        e.Graphics.DrawString(If(bc.Command.StartsWith("@"), Mid(bc.Command, 2), bc.Command) & " : ", LabelPrint.Font, PrintTextColor, CommandRectangle, stringFormat)
         e.Graphics.DrawString(bc.Title, LabelPrint.Font, PrintTextColor, TitleRectangle, stringFormat)
 
 
@@ -649,7 +649,7 @@ Public Class frmPrinting
         Dim PrntDoc As New System.Drawing.Printing.PrintDocument()
         ' The printer name is set only for an installed printer. Otherwise the document keeps the
         ' system default printer.
-        If Linq.Enumerable.Contains(Linq.Enumerable.Cast(Of String)(PrinterSettings.InstalledPrinters), SelectedPrinter) Then
+        If PrinterSettings.InstalledPrinters.Cast(Of String).Contains(SelectedPrinter) Then
             PrntDoc.PrinterSettings.PrinterName = SelectedPrinter
         End If
 
@@ -672,7 +672,7 @@ Public Class frmPrinting
 
         Dim SelectedPrinter As String = Me.ComboBoxPrinters.Text
         Dim PrntDoc As New System.Drawing.Printing.PrintDocument()
-        If Linq.Enumerable.Contains(Linq.Enumerable.Cast(Of String)(PrinterSettings.InstalledPrinters), SelectedPrinter) Then
+        If PrinterSettings.InstalledPrinters.Cast(Of String).Contains(SelectedPrinter) Then
             PrntDoc.PrinterSettings.PrinterName = SelectedPrinter
         End If
 

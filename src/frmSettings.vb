@@ -49,7 +49,7 @@ Public Class frmSettings
         ' so a missing key and a reset look alike.
         PanelPrintColorInner.BackColor = ColorTranslator.FromWin32(SettingsFile.GetInteger("Settings", "TextColor", ColorTranslator.ToWin32(PanelInner.BackColor)))
         ' A missing key counts as "Yes"; any other stored value turns detection off.
-        CheckBoxAutoUSBdetect.Checked = IIf(SettingsFile.GetString("Settings", "AutoUSB", "Yes") = "Yes", True, False)
+        CheckBoxAutoUSBdetect.Checked = SettingsFile.GetString("Settings", "AutoUSB", "Yes") = "Yes"
         ' Set only after the checkbox is filled from the settings, so the CheckedChanged handler
         ' does not write the loaded value straight back.
         isLoaded = True
@@ -103,7 +103,7 @@ Public Class frmSettings
     End Sub
 
     Private Sub CheckBoxAutoUSBdetect_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxAutoUSBdetect.CheckedChanged
-        If isLoaded Then SettingsFile.WriteString("Settings", "AutoUSB", IIf(CheckBoxAutoUSBdetect.Checked, "Yes", "No").ToString)
+        If isLoaded Then SettingsFile.WriteString("Settings", "AutoUSB", If(CheckBoxAutoUSBdetect.Checked, "Yes", "No"))
     End Sub
 
     Private Sub PanelInner_Paint(sender As Object, e As PaintEventArgs) Handles PanelInner.Paint
