@@ -104,24 +104,19 @@ Public Class frmEditCommand
         If e.Index >= 0 Then
             Dim combo = CType(sender, ComboBox)
             Dim brush = New SolidBrush(Color.FromArgb(32, 54, 100))
-            Dim rect = e.Bounds
-
-            Dim index = If(e.Index >= 0, e.Index, 0)
 
             ' Draw the background of the ComboBox control for each item.
             If (e.State And DrawItemState.Selected) <> 0 Then
                 ' Draw the background of the current item.
-                e.Graphics.FillRectangle(brush, rect)
-                Dim foreBrush = Brushes.White
+                e.Graphics.FillRectangle(brush, e.Bounds)
 
                 ' Draw the text of the current item.
-                e.Graphics.DrawString(combo.Items(index).ToString(), e.Font, foreBrush, e.Bounds, StringFormat.GenericDefault)
+                e.Graphics.DrawString(combo.Items(e.Index).ToString(), e.Font, Brushes.White, e.Bounds, StringFormat.GenericDefault)
             Else
-                e.Graphics.FillRectangle(Brushes.White, rect)
-                Dim foreBrush = brush
+                e.Graphics.FillRectangle(Brushes.White, e.Bounds)
 
                 ' Draw the text of the current item.
-                e.Graphics.DrawString(combo.Items(index).ToString(), e.Font, foreBrush, e.Bounds, StringFormat.GenericDefault)
+                e.Graphics.DrawString(combo.Items(e.Index).ToString(), e.Font, brush, e.Bounds, StringFormat.GenericDefault)
             End If
             brush.Dispose()
         End If

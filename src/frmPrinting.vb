@@ -185,23 +185,16 @@ Public Class frmPrinting
         If e.Index >= 0 Then
             Dim combo As ComboBox = DirectCast(sender, ComboBox)
             Dim brsh As Brush = New SolidBrush(Color.FromArgb(32, 54, 100))
-            Dim bounds = e.Bounds
 
             ' Draw the background of the item.
-            Dim myBrush As Brush
-            Dim Index As Integer = If(e.Index >= 0, e.Index, 0)
-
-
             If (e.State And DrawItemState.Selected) <> 0 Then
                 ' Item is selected
-                e.Graphics.FillRectangle(brsh, bounds)
-                myBrush = Brushes.White
-                e.Graphics.DrawString(combo.Items(Index).ToString(), e.Font, myBrush, e.Bounds, StringFormat.GenericDefault)
+                e.Graphics.FillRectangle(brsh, e.Bounds)
+                e.Graphics.DrawString(combo.Items(e.Index).ToString(), e.Font, Brushes.White, e.Bounds, StringFormat.GenericDefault)
             Else
                 ' Not selected 
-                e.Graphics.FillRectangle(Brushes.White, bounds)
-                myBrush = brsh
-                e.Graphics.DrawString(combo.Items(Index).ToString(), e.Font, myBrush, e.Bounds, StringFormat.GenericDefault)
+                e.Graphics.FillRectangle(Brushes.White, e.Bounds)
+                e.Graphics.DrawString(combo.Items(e.Index).ToString(), e.Font, brsh, e.Bounds, StringFormat.GenericDefault)
             End If
             brsh.Dispose()
         End If
