@@ -67,7 +67,7 @@ Public Class frmPrinting
         Me.ComboBoxPrinters.Items.Clear()
         Dim DefaultPrinter As String = ""
 
-        ' 1 Find a PDF printer.
+        ' Find a PDF printer.
         For Each _printer As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
             ' The loops do not stop at a match, so the last matching printer wins. A Microsoft PDF
             ' printer is preferred over any other PDF printer.

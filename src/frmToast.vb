@@ -66,9 +66,7 @@ Public Class frmToast
 
         ' Zero never starts the timer, so the toast stays until clicked and the label keeps its
         ' designer text.
-        If CloseTime = 0 Then
-
-        Else
+        If CloseTime <> 0 Then
             TimerClose.Start()
             ' Called once here so the count shows at once instead of after the first 1000 ms
             ' interval.

@@ -1,4 +1,4 @@
-''' <summary>The dialogs of the first commit, as frmMain opens them.</summary>
+''' <summary>The dialogs, as frmMain opens them.</summary>
 Public Class DialogTests
     <Fact>
     Public Sub DeleteMessageYesSetsTheFlag()

@@ -1,4 +1,4 @@
-''' <summary>The main window's jobs, through its buttons and the dialogs they open.</summary>
+''' <summary>The main window, through its buttons and the dialogs they open.</summary>
 Public Class MainTests
     <Fact>
     Public Sub StartShowsTheSettingsPageInsideTheWindow()
