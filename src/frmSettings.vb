@@ -3,7 +3,7 @@ Public Class frmSettings
     Private Sub PictureBoxBackGround_Click(sender As Object, e As EventArgs) Handles PictureBoxBackGround.Click
 
         If My.Computer.Keyboard.CtrlKeyDown Then
-            PictureBoxBackGround.Image() = My.Resources.DocumentBackGround
+            PictureBoxBackGround.Image = My.Resources.DocumentBackGround
             ' An empty LogoPath is what Load treats as "use the built-in background".
             SettingsFile.WriteString("Printing", "LogoPath", "")
 
@@ -19,7 +19,7 @@ Public Class frmSettings
                     ' file leaves the current image and stored path unchanged.
                     Dim bp As Bitmap = New Bitmap(openFileDialog.FileName)
                     If Not IsNothing(PictureBoxBackGround.Image) Then PictureBoxBackGround.Image.Dispose()
-                    PictureBoxBackGround.Image() = bp
+                    PictureBoxBackGround.Image = bp
                     SettingsFile.WriteString("Printing", "LogoPath", openFileDialog.FileName)
 
                 Catch
@@ -39,10 +39,10 @@ Public Class frmSettings
             Try
                 PictureBoxBackGround.Image = Bitmap.FromFile(LogoPath)
             Catch ' No longer a readable image: the built-in one, as printing then uses.
-                PictureBoxBackGround.Image() = My.Resources.DocumentBackGround
+                PictureBoxBackGround.Image = My.Resources.DocumentBackGround
             End Try
         Else
-            PictureBoxBackGround.Image() = My.Resources.DocumentBackGround
+            PictureBoxBackGround.Image = My.Resources.DocumentBackGround
         End If
 
         ' The default text colour is PanelInner's back colour, the same value a Ctrl-click stores,
