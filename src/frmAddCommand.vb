@@ -113,6 +113,9 @@ Public Class frmAddCommand
     Sub FillList()
         Dim _isValid As Boolean
 
+        ' Mono raises CellValueChanged for each cell that Rows.Add fills; the ticks set here are
+        ' no user's, so the selection sync waits until the list is whole.
+        isLoaded = False
         Me.Cursor = Cursors.WaitCursor
         DataGridViewSettings.Rows.Clear()
         DataGridViewSettings.SuspendLayout()
@@ -161,6 +164,7 @@ Public Class frmAddCommand
         DataGridViewSettings.ResumeLayout()
 
         Me.Cursor = Cursors.Default
+        isLoaded = True
     End Sub
 
     Private Sub Panel3_Paint(sender As Object, e As PaintEventArgs) Handles Panel3.Paint

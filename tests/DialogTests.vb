@@ -50,11 +50,11 @@ Public Class DialogTests
         Dim all As String = "", beep As String = "", beeperVolume As String = "", enabled As Boolean
         WhenShown(Of frmAddCommand)(Sub(f)
                                         all = Rows(f.DataGridViewSettings, 1)
+                                        Tick(f, "BEEPVL")
                                         f.TextBoxFilter.Text = "beep"
                                         beep = Rows(f.DataGridViewSettings, 1)
                                         f.TextBoxFilter.Text = "beeper vol"
                                         beeperVolume = Rows(f.DataGridViewSettings, 1)
-                                        Tick(f, "BEEPVL")
                                         enabled = f.LabelButtonAdd.Enabled
                                         Click(f.LabelButtonAdd)
                                     End Sub)
